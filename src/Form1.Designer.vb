@@ -37,6 +37,7 @@ Partial Class Form1
         Me.DilDeğiştirTo = New System.Windows.Forms.ToolStripMenuItem()
         Me.TürkçeTo = New System.Windows.Forms.ToolStripMenuItem()
         Me.İngilizceTo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.t1lisans = New System.Windows.Forms.ToolStripStatusLabel()
         Me.GBox1.SuspendLayout()
         Me.GBox2.SuspendLayout()
         Me.Panel2.SuspendLayout()
@@ -175,7 +176,7 @@ Partial Class Form1
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AyarlarTo})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AyarlarTo, Me.t1lisans})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 596)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(429, 22)
@@ -211,6 +212,11 @@ Partial Class Form1
         Me.İngilizceTo.Name = "İngilizceTo"
         Me.İngilizceTo.Size = New System.Drawing.Size(180, 22)
         Me.İngilizceTo.Text = "İngilizce"
+        '
+        't1lisans
+        '
+        Me.t1lisans.Name = "t1lisans"
+        Me.t1lisans.Size = New System.Drawing.Size(0, 17)
         '
         'Form1
         '
@@ -254,4 +260,5 @@ Partial Class Form1
     Friend WithEvents DilDeğiştirTo As ToolStripMenuItem
     Friend WithEvents TürkçeTo As ToolStripMenuItem
     Friend WithEvents İngilizceTo As ToolStripMenuItem
+    Friend WithEvents t1lisans As ToolStripStatusLabel
 End Class

@@ -29,7 +29,7 @@ End Sub
     End Sub
 
     Private Sub hakkindaBt_Click(sender As Object, e As EventArgs) Handles hakkindaBt.Click
-        Hakkında.Show()
+        lisans.Show()
     End Sub
     ''' <summary>
     ''' Loads the exception site list into TextBox1. A missing file leaves TextBox1 unchanged and

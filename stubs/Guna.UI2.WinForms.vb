@@ -74,8 +74,8 @@ Namespace Global.Guna.UI2.WinForms
         Private Const HeaderHeight As Integer = 40
 
         Public ReadOnly Property ShadowDecoration As New ShadowDecoration()
-        Public Property BorderColor As Color = Color.FromArgb(213, 218, 223)
-        Public Property CustomBorderColor As Color = Color.FromArgb(225, 229, 235)
+        Public Property BorderColor As Color = SystemColors.ControlDark
+        Public Property CustomBorderColor As Color = SystemColors.Control
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Using header As New SolidBrush(CustomBorderColor), border As New Pen(BorderColor)

@@ -19,9 +19,10 @@ Public Class IniFiless
 
     ''' <summary>Replaces the key's value, or adds the key, and its section, creating the file when it is missing.</summary>
     Public Sub Yaz(ByVal section As String, ByVal key As String, ByVal value As String)
-        Dim lines As New List(Of String)(ReadLines())
+        Dim existing As String() = ReadLines()
         Dim sectionEnd As Integer
-        Dim index As Integer = Find(lines.ToArray(), section, key, sectionEnd)
+        Dim index As Integer = Find(existing, section, key, sectionEnd)
+        Dim lines As New List(Of String)(existing)
         If index >= 0 Then
             lines(index) = key & "=" & value
         ElseIf sectionEnd >= 0 Then
@@ -33,6 +34,7 @@ Public Class IniFiless
         File.WriteAllLines(path, lines)
     End Sub
 
+    ''' <summary>The file's lines; none when the file or its folder is missing.</summary>
     Private Function ReadLines() As String()
         Try
             Return File.ReadAllLines(path)

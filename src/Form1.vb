@@ -20,7 +20,7 @@ MsgBox("Java Exception Site List Güncellendi", MsgBoxStyle.Information)
 End Using
 Catch ex As Exception
 ' Every failure, including a missing folder, shows this same message.
-MsgBox("Sisteminiz Engel Oluyor Yönetici olduğunuzdan Emin Olun", vbObjectError)
+MsgBox("Sisteminiz Engel Oluyor Yönetici olduğunuzdan Emin Olun", MsgBoxStyle.Critical)
 End Try
 End Sub
 
@@ -76,6 +76,8 @@ End Sub
         Dim xmlDocument As New XmlDocument()
         ' No resolver means external DTDs and entities are never fetched.
         xmlDocument.XmlResolver = Nothing
+        ' Without the language file the designer's Turkish texts stay.
+        If Not File.Exists(selectedLanguage & ".xml") Then Exit Sub
         xmlDocument.Load(selectedLanguage & ".xml")
         ' Every element below must exist, or InnerText throws and Load fails.
         Dim okuNode As XmlNode = xmlDocument.SelectSingleNode("/language/oku")

@@ -7,11 +7,13 @@ Public Class Form1Tests
         End Get
     End Property
 
-    ' The lines that Setting.ini gets from the Türkçe and İngilizce items, which then restart the program.
+    ' The lines that Setting.ini gets from the Türkçe and İngilizce items, which then restart the program,
+    ' and a language that has no file here.
     <Theory>
     <InlineData(Nothing, "JAVA Security Exception Toplu Site Ekleme v1", "OKU", "İngilizce")>
     <InlineData("language.tr-TR", "JAVA Security Exception Toplu Site Ekleme v1", "OKU", "İngilizce")>
     <InlineData("language=en-US", "JAVA Security Exception Bulk Site Adder v1", "READ", "English")>
+    <InlineData("language=de-DE", "JAVA Security Exception Toplu Site Ekleme v1", "OKU", "İngilizce")>
     Public Sub StartShowsTheLanguageThatSettingIniNames(setting As String, title As String, oku As String, english As String)
         If setting IsNot Nothing Then File.WriteAllText("setting.ini", setting)
         Dim form = StartForm1()

@@ -59,8 +59,7 @@ End Sub
         Dim settingsFile As String = "setting.ini"
         Dim selectedLanguage As String = ""
         If File.Exists(settingsFile) Then
-            Dim settingsLines As String() = File.ReadAllLines(settingsFile)
-            For Each line As String In settingsLines
+            For Each line As String In File.ReadAllLines(settingsFile)
                 ' Only the first matching line counts. For example, "language=en-US" loads
                 ' "en-US.xml".
                 If line.StartsWith("language=") Then
@@ -80,36 +79,16 @@ End Sub
         If Not File.Exists(selectedLanguage & ".xml") Then Exit Sub
         xmlDocument.Load(selectedLanguage & ".xml")
         ' Every element below must exist, or InnerText throws and Load fails.
-        Dim okuNode As XmlNode = xmlDocument.SelectSingleNode("/language/oku")
-        Dim okuText As String = okuNode.InnerText
-        Dim yazNode As XmlNode = xmlDocument.SelectSingleNode("/language/yaz")
-        Dim yazText As String = yazNode.InnerText
-        Dim hakkindaNode As XmlNode = xmlDocument.SelectSingleNode("/language/hakkindaBt")
-        Dim hakkindaText As String = hakkindaNode.InnerText
-        Dim gbox1Node As XmlNode = xmlDocument.SelectSingleNode("/language/gbox1")
-        Dim gbox1Text As String = gbox1Node.InnerText
-        Dim gbox2Node As XmlNode = xmlDocument.SelectSingleNode("/language/gbox2")
-        Dim gbox2Text As String = gbox2Node.InnerText
-        Dim AyarlarNode As XmlNode = xmlDocument.SelectSingleNode("/language/Ayarlar")
-        Dim AyarlarText As String = AyarlarNode.InnerText
-        Dim degisNode As XmlNode = xmlDocument.SelectSingleNode("/language/DilDeğiştir")
-        Dim degisText As String = degisNode.InnerText
-        Dim trNode As XmlNode = xmlDocument.SelectSingleNode("/language/Türkçe")
-        Dim trText As String = trNode.InnerText
-        Dim enNode As XmlNode = xmlDocument.SelectSingleNode("/language/İngilizce")
-        Dim enText As String = enNode.InnerText
-        Dim baslikNode As XmlNode = xmlDocument.SelectSingleNode("/language/baslik")
-        Dim baslikText As String = baslikNode.InnerText
-        Me.Text = baslikText
-        oku.Text = okuText
-        yaz.Text = yazText
-        hakkindaBt.Text = hakkindaText
-        GBox1.Text = gbox1Text
-        GBox2.Text = gbox2Text
-        AyarlarTo.Text = AyarlarText
-        DilDeğiştirTo.Text = degisText
-        TürkçeTo.Text = trText
-        İngilizceTo.Text = enText
+        Me.Text = xmlDocument.SelectSingleNode("/language/baslik").InnerText
+        oku.Text = xmlDocument.SelectSingleNode("/language/oku").InnerText
+        yaz.Text = xmlDocument.SelectSingleNode("/language/yaz").InnerText
+        hakkindaBt.Text = xmlDocument.SelectSingleNode("/language/hakkindaBt").InnerText
+        GBox1.Text = xmlDocument.SelectSingleNode("/language/gbox1").InnerText
+        GBox2.Text = xmlDocument.SelectSingleNode("/language/gbox2").InnerText
+        AyarlarTo.Text = xmlDocument.SelectSingleNode("/language/Ayarlar").InnerText
+        DilDeğiştirTo.Text = xmlDocument.SelectSingleNode("/language/DilDeğiştir").InnerText
+        TürkçeTo.Text = xmlDocument.SelectSingleNode("/language/Türkçe").InnerText
+        İngilizceTo.Text = xmlDocument.SelectSingleNode("/language/İngilizce").InnerText
     End Sub
 
     Private Sub TürkçeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TürkçeTo.Click

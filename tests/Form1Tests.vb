@@ -7,7 +7,7 @@ Public Class Form1Tests
         End Get
     End Property
 
-    ' The lines that Setting.ini gets from the Türkçe and İngilizce items, which then restart the program,
+    ' The lines that setting.ini gets from the Türkçe and İngilizce items, which then restart the program,
     ' and a language that has no file here.
     <Theory>
     <InlineData(Nothing, "JAVA Security Exception Toplu Site Ekleme v1", "OKU", "İngilizce")>
